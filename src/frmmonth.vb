@@ -28,18 +28,23 @@ Public Class frmmonth
         Dim txttaxes As Decimal
 
 
-        ' Locals shadow the same-named text boxes, so Me. is needed here. CDec throws on empty or
-        ' non-numeric text.
-        txtnet = CDec(Me.txtnet.Text)
+        ' Locals shadow the same-named text boxes, so Me. is needed here. Empty or non-numeric
+        ' text is reported, and Plus or Minus keeps its last result.
+        Try
+            txtnet = CDec(Me.txtnet.Text)
 
-        txtcar = CDec(Me.txtcar.Text)
+            txtcar = CDec(Me.txtcar.Text)
 
 
-        txtfood = CDec(Me.txtfood.Text)
-        txtmort = CDec(Me.txtmort.Text)
-        txtut = CDec(Me.txtut.Text)
-        txttaxes = CDec(Me.txttaxes.Text)
-        txtclothes = CDec(Me.txtclothes.Text)
+            txtfood = CDec(Me.txtfood.Text)
+            txtmort = CDec(Me.txtmort.Text)
+            txtut = CDec(Me.txtut.Text)
+            txttaxes = CDec(Me.txttaxes.Text)
+            txtclothes = CDec(Me.txtclothes.Text)
+        Catch ex As InvalidCastException
+            MessageBox.Show("Enter a number in each field.", Me.Text)
+            Exit Sub
+        End Try
 
         ' A negative result means a shortfall, e.g. 2000 net less 2100 costs gives -100.
         x = txtnet - txtcar - txtfood - txtmort - txtut - txttaxes - txtclothes

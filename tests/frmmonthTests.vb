@@ -25,10 +25,27 @@ Public Class frmmonthTests
     End Sub
 
     <Fact>
-    Public Sub FigureOutWithAnEmptyEntryThrows()
+    Public Sub FigureOutWithAnEmptyEntryShowsAMessageAndKeepsTheResult()
         Dim form As frmmonth = ShowMonthTab()
+        form.txtplmin.Text = "280.00"
         form.txtut.Text = ""
-        Assert.Throws(Of InvalidCastException)(Sub() form.cmdex.PerformClick())
+        Dim messageShown As Boolean = False
+        Dim closeMessage As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler closeMessage.Tick, Sub()
+                                          For Each open As Form In Application.OpenForms
+                                              If open IsNot form Then
+                                                  closeMessage.Stop()
+                                                  messageShown = True
+                                                  open.Close()
+                                                  Exit For
+                                              End If
+                                          Next
+                                      End Sub
+        closeMessage.Start()
+        form.cmdex.PerformClick()
+        closeMessage.Stop()
+        Assert.True(messageShown)
+        Assert.Equal("280.00", form.txtplmin.Text)
         form.Close()
     End Sub
 

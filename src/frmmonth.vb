@@ -17,38 +17,37 @@ Public Class frmmonth
     End Sub
 
     Private Sub cmdex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdex.Click
-        Dim x As Decimal
-        Dim txtnet As Decimal
+        Dim plmin As Decimal
+        Dim net As Decimal
 
-        Dim txtclothes As Decimal
-        Dim txtcar As Decimal
-        Dim txtfood As Decimal
-        Dim txtmort As Decimal
-        Dim txtut As Decimal
-        Dim txttaxes As Decimal
+        Dim clothes As Decimal
+        Dim car As Decimal
+        Dim food As Decimal
+        Dim mort As Decimal
+        Dim ut As Decimal
+        Dim taxes As Decimal
 
 
-        ' Locals shadow the same-named text boxes, so Me. is needed here. Empty or non-numeric
-        ' text is reported, and Plus or Minus keeps its last result.
+        ' Empty or non-numeric text is reported, and Plus or Minus keeps its last result.
         Try
-            txtnet = CDec(Me.txtnet.Text)
+            net = CDec(Me.txtnet.Text)
 
-            txtcar = CDec(Me.txtcar.Text)
+            car = CDec(Me.txtcar.Text)
 
 
-            txtfood = CDec(Me.txtfood.Text)
-            txtmort = CDec(Me.txtmort.Text)
-            txtut = CDec(Me.txtut.Text)
-            txttaxes = CDec(Me.txttaxes.Text)
-            txtclothes = CDec(Me.txtclothes.Text)
+            food = CDec(Me.txtfood.Text)
+            mort = CDec(Me.txtmort.Text)
+            ut = CDec(Me.txtut.Text)
+            taxes = CDec(Me.txttaxes.Text)
+            clothes = CDec(Me.txtclothes.Text)
         Catch ex As InvalidCastException
             MessageBox.Show("Enter a number in each field.", Me.Text)
             Exit Sub
         End Try
 
         ' A negative result means a shortfall, e.g. 2000 net less 2100 costs gives -100.
-        x = txtnet - txtcar - txtfood - txtmort - txtut - txttaxes - txtclothes
-        Me.txtplmin.Text = CStr(x)
+        plmin = net - car - food - mort - ut - taxes - clothes
+        Me.txtplmin.Text = CStr(plmin)
 
 
     End Sub

@@ -24,7 +24,7 @@ Partial Class frmmonth
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
     Friend WithEvents lblwelcome As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdwelcomeexit As System.Windows.Forms.Button
     Friend WithEvents lblcopyright As System.Windows.Forms.Label
     Friend WithEvents lblnet As System.Windows.Forms.Label
     Friend WithEvents txtnet As System.Windows.Forms.TextBox
@@ -49,7 +49,7 @@ Partial Class frmmonth
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.TabPage5 = New System.Windows.Forms.TabPage
         Me.lblwelcome = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.cmdwelcomeexit = New System.Windows.Forms.Button
         Me.TabPage1 = New System.Windows.Forms.TabPage
         Me.cmdex = New System.Windows.Forms.Button
         Me.txtplmin = New System.Windows.Forms.TextBox
@@ -91,7 +91,7 @@ Partial Class frmmonth
         'TabPage5
         '
         Me.TabPage5.Controls.Add(Me.lblwelcome)
-        Me.TabPage5.Controls.Add(Me.Button1)
+        Me.TabPage5.Controls.Add(Me.cmdwelcomeexit)
         Me.TabPage5.Location = New System.Drawing.Point(4, 22)
         Me.TabPage5.Name = "TabPage5"
         Me.TabPage5.Size = New System.Drawing.Size(616, 238)
@@ -108,14 +108,14 @@ Partial Class frmmonth
         Me.lblwelcome.Text = "Welcome to the Monthly Expense Program. "
         Me.lblwelcome.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Button1
+        'cmdwelcomeexit
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(280, 224)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(200, 24)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "End Program"
+        Me.cmdwelcomeexit.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdwelcomeexit.Location = New System.Drawing.Point(280, 224)
+        Me.cmdwelcomeexit.Name = "cmdwelcomeexit"
+        Me.cmdwelcomeexit.Size = New System.Drawing.Size(200, 24)
+        Me.cmdwelcomeexit.TabIndex = 3
+        Me.cmdwelcomeexit.Text = "End Program"
         '
         'TabPage1
         '

@@ -12,7 +12,7 @@ Public Class frmmonth
 
     End Sub 'New
 
-    Private Sub cmdexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexit.Click, Button1.Click
+    Private Sub cmdexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdexit.Click, cmdwelcomeexit.Click
         Application.Exit()
     End Sub
 

@@ -18,11 +18,11 @@ Partial Class frmmonth
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabmain As System.Windows.Forms.TabControl
     Friend WithEvents lblmain As System.Windows.Forms.Label
     Friend WithEvents cmdexit As System.Windows.Forms.Button
-    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents tabmonth As System.Windows.Forms.TabPage
+    Friend WithEvents tabwelcome As System.Windows.Forms.TabPage
     Friend WithEvents lblwelcome As System.Windows.Forms.Label
     Friend WithEvents cmdwelcomeexit As System.Windows.Forms.Button
     Friend WithEvents lblcopyright As System.Windows.Forms.Label
@@ -46,11 +46,11 @@ Partial Class frmmonth
     Friend WithEvents cmdex As System.Windows.Forms.Button
     Friend WithEvents cmdclear As System.Windows.Forms.Button
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Me.TabControl1 = New System.Windows.Forms.TabControl
-        Me.TabPage5 = New System.Windows.Forms.TabPage
+        Me.tabmain = New System.Windows.Forms.TabControl
+        Me.tabwelcome = New System.Windows.Forms.TabPage
         Me.lblwelcome = New System.Windows.Forms.Label
         Me.cmdwelcomeexit = New System.Windows.Forms.Button
-        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.tabmonth = New System.Windows.Forms.TabPage
         Me.cmdex = New System.Windows.Forms.Button
         Me.txtplmin = New System.Windows.Forms.TextBox
         Me.lblplmin = New System.Windows.Forms.Label
@@ -73,30 +73,30 @@ Partial Class frmmonth
         Me.cmdexit = New System.Windows.Forms.Button
         Me.lblcopyright = New System.Windows.Forms.Label
         Me.cmdclear = New System.Windows.Forms.Button
-        Me.TabControl1.SuspendLayout()
-        Me.TabPage5.SuspendLayout()
-        Me.TabPage1.SuspendLayout()
+        Me.tabmain.SuspendLayout()
+        Me.tabwelcome.SuspendLayout()
+        Me.tabmonth.SuspendLayout()
         Me.SuspendLayout()
         '
-        'TabControl1
+        'tabmain
         '
-        Me.TabControl1.Controls.Add(Me.TabPage5)
-        Me.TabControl1.Controls.Add(Me.TabPage1)
-        Me.TabControl1.Location = New System.Drawing.Point(8, 48)
-        Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(624, 264)
-        Me.TabControl1.TabIndex = 0
+        Me.tabmain.Controls.Add(Me.tabwelcome)
+        Me.tabmain.Controls.Add(Me.tabmonth)
+        Me.tabmain.Location = New System.Drawing.Point(8, 48)
+        Me.tabmain.Name = "tabmain"
+        Me.tabmain.SelectedIndex = 0
+        Me.tabmain.Size = New System.Drawing.Size(624, 264)
+        Me.tabmain.TabIndex = 0
         '
-        'TabPage5
+        'tabwelcome
         '
-        Me.TabPage5.Controls.Add(Me.lblwelcome)
-        Me.TabPage5.Controls.Add(Me.cmdwelcomeexit)
-        Me.TabPage5.Location = New System.Drawing.Point(4, 22)
-        Me.TabPage5.Name = "TabPage5"
-        Me.TabPage5.Size = New System.Drawing.Size(616, 238)
-        Me.TabPage5.TabIndex = 4
-        Me.TabPage5.Text = "Welcome"
+        Me.tabwelcome.Controls.Add(Me.lblwelcome)
+        Me.tabwelcome.Controls.Add(Me.cmdwelcomeexit)
+        Me.tabwelcome.Location = New System.Drawing.Point(4, 22)
+        Me.tabwelcome.Name = "tabwelcome"
+        Me.tabwelcome.Size = New System.Drawing.Size(616, 238)
+        Me.tabwelcome.TabIndex = 4
+        Me.tabwelcome.Text = "Welcome"
         '
         'lblwelcome
         '
@@ -117,32 +117,32 @@ Partial Class frmmonth
         Me.cmdwelcomeexit.TabIndex = 3
         Me.cmdwelcomeexit.Text = "End Program"
         '
-        'TabPage1
+        'tabmonth
         '
-        Me.TabPage1.Controls.Add(Me.cmdex)
-        Me.TabPage1.Controls.Add(Me.txtplmin)
-        Me.TabPage1.Controls.Add(Me.lblplmin)
-        Me.TabPage1.Controls.Add(Me.txtut)
-        Me.TabPage1.Controls.Add(Me.txttaxes)
-        Me.TabPage1.Controls.Add(Me.txtmort)
-        Me.TabPage1.Controls.Add(Me.lblulti)
-        Me.TabPage1.Controls.Add(Me.lblTaxes)
-        Me.TabPage1.Controls.Add(Me.lblmort)
-        Me.TabPage1.Controls.Add(Me.txtclothes)
-        Me.TabPage1.Controls.Add(Me.txtcar)
-        Me.TabPage1.Controls.Add(Me.txtfood)
-        Me.TabPage1.Controls.Add(Me.lbl12)
-        Me.TabPage1.Controls.Add(Me.lblGroc)
-        Me.TabPage1.Controls.Add(Me.lblcar)
-        Me.TabPage1.Controls.Add(Me.lblClothes)
-        Me.TabPage1.Controls.Add(Me.txtnet)
-        Me.TabPage1.Controls.Add(Me.lblnet)
-        Me.TabPage1.Controls.Add(Me.cmdclear)
-        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
-        Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(616, 238)
-        Me.TabPage1.TabIndex = 0
-        Me.TabPage1.Text = "Month"
+        Me.tabmonth.Controls.Add(Me.cmdex)
+        Me.tabmonth.Controls.Add(Me.txtplmin)
+        Me.tabmonth.Controls.Add(Me.lblplmin)
+        Me.tabmonth.Controls.Add(Me.txtut)
+        Me.tabmonth.Controls.Add(Me.txttaxes)
+        Me.tabmonth.Controls.Add(Me.txtmort)
+        Me.tabmonth.Controls.Add(Me.lblulti)
+        Me.tabmonth.Controls.Add(Me.lblTaxes)
+        Me.tabmonth.Controls.Add(Me.lblmort)
+        Me.tabmonth.Controls.Add(Me.txtclothes)
+        Me.tabmonth.Controls.Add(Me.txtcar)
+        Me.tabmonth.Controls.Add(Me.txtfood)
+        Me.tabmonth.Controls.Add(Me.lbl12)
+        Me.tabmonth.Controls.Add(Me.lblGroc)
+        Me.tabmonth.Controls.Add(Me.lblcar)
+        Me.tabmonth.Controls.Add(Me.lblClothes)
+        Me.tabmonth.Controls.Add(Me.txtnet)
+        Me.tabmonth.Controls.Add(Me.lblnet)
+        Me.tabmonth.Controls.Add(Me.cmdclear)
+        Me.tabmonth.Location = New System.Drawing.Point(4, 22)
+        Me.tabmonth.Name = "tabmonth"
+        Me.tabmonth.Size = New System.Drawing.Size(616, 238)
+        Me.tabmonth.TabIndex = 0
+        Me.tabmonth.Text = "Month"
         '
         'cmdex
         '
@@ -349,12 +349,12 @@ Partial Class frmmonth
         Me.Controls.Add(Me.lblcopyright)
         Me.Controls.Add(Me.cmdexit)
         Me.Controls.Add(Me.lblmain)
-        Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.tabmain)
         Me.Name = "frmmonth"
         Me.Text = "Monthly Expense"
-        Me.TabControl1.ResumeLayout(False)
-        Me.TabPage5.ResumeLayout(False)
-        Me.TabPage1.ResumeLayout(False)
+        Me.tabmain.ResumeLayout(False)
+        Me.tabwelcome.ResumeLayout(False)
+        Me.tabmonth.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub

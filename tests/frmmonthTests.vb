@@ -5,7 +5,7 @@ Public Class frmmonthTests
         Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
         Dim form As New frmmonth
         form.Show()
-        form.TabControl1.SelectedTab = form.TabPage1
+        form.tabmain.SelectedTab = form.tabmonth
         Return form
     End Function
 

@@ -31,13 +31,13 @@ Partial Class frmmonth
     Friend WithEvents lblClothes As System.Windows.Forms.Label
     Friend WithEvents lblcar As System.Windows.Forms.Label
     Friend WithEvents lblGroc As System.Windows.Forms.Label
-    Friend WithEvents lbl12 As System.Windows.Forms.Label
+    Friend WithEvents lblcost As System.Windows.Forms.Label
     Friend WithEvents txtfood As System.Windows.Forms.TextBox
     Friend WithEvents txtcar As System.Windows.Forms.TextBox
     Friend WithEvents txtclothes As System.Windows.Forms.TextBox
     Friend WithEvents lblmort As System.Windows.Forms.Label
     Friend WithEvents lblTaxes As System.Windows.Forms.Label
-    Friend WithEvents lblulti As System.Windows.Forms.Label
+    Friend WithEvents lblut As System.Windows.Forms.Label
     Friend WithEvents txtmort As System.Windows.Forms.TextBox
     Friend WithEvents txttaxes As System.Windows.Forms.TextBox
     Friend WithEvents txtut As System.Windows.Forms.TextBox
@@ -57,13 +57,13 @@ Partial Class frmmonth
         Me.txtut = New System.Windows.Forms.TextBox
         Me.txttaxes = New System.Windows.Forms.TextBox
         Me.txtmort = New System.Windows.Forms.TextBox
-        Me.lblulti = New System.Windows.Forms.Label
+        Me.lblut = New System.Windows.Forms.Label
         Me.lblTaxes = New System.Windows.Forms.Label
         Me.lblmort = New System.Windows.Forms.Label
         Me.txtclothes = New System.Windows.Forms.TextBox
         Me.txtcar = New System.Windows.Forms.TextBox
         Me.txtfood = New System.Windows.Forms.TextBox
-        Me.lbl12 = New System.Windows.Forms.Label
+        Me.lblcost = New System.Windows.Forms.Label
         Me.lblGroc = New System.Windows.Forms.Label
         Me.lblcar = New System.Windows.Forms.Label
         Me.lblClothes = New System.Windows.Forms.Label
@@ -125,13 +125,13 @@ Partial Class frmmonth
         Me.tabmonth.Controls.Add(Me.txtut)
         Me.tabmonth.Controls.Add(Me.txttaxes)
         Me.tabmonth.Controls.Add(Me.txtmort)
-        Me.tabmonth.Controls.Add(Me.lblulti)
+        Me.tabmonth.Controls.Add(Me.lblut)
         Me.tabmonth.Controls.Add(Me.lblTaxes)
         Me.tabmonth.Controls.Add(Me.lblmort)
         Me.tabmonth.Controls.Add(Me.txtclothes)
         Me.tabmonth.Controls.Add(Me.txtcar)
         Me.tabmonth.Controls.Add(Me.txtfood)
-        Me.tabmonth.Controls.Add(Me.lbl12)
+        Me.tabmonth.Controls.Add(Me.lblcost)
         Me.tabmonth.Controls.Add(Me.lblGroc)
         Me.tabmonth.Controls.Add(Me.lblcar)
         Me.tabmonth.Controls.Add(Me.lblClothes)
@@ -195,15 +195,15 @@ Partial Class frmmonth
         Me.txtmort.TabIndex = 12
         Me.txtmort.Text = "0.00"
         '
-        'lblulti
+        'lblut
         '
-        Me.lblulti.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblulti.Location = New System.Drawing.Point(296, 136)
-        Me.lblulti.Name = "lblulti"
-        Me.lblulti.Size = New System.Drawing.Size(120, 24)
-        Me.lblulti.TabIndex = 11
-        Me.lblulti.Text = "Utilities"
-        Me.lblulti.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblut.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblut.Location = New System.Drawing.Point(296, 136)
+        Me.lblut.Name = "lblut"
+        Me.lblut.Size = New System.Drawing.Size(120, 24)
+        Me.lblut.TabIndex = 11
+        Me.lblut.Text = "Utilities"
+        Me.lblut.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblTaxes
         '
@@ -249,15 +249,15 @@ Partial Class frmmonth
         Me.txtfood.TabIndex = 6
         Me.txtfood.Text = "0.00"
         '
-        'lbl12
+        'lblcost
         '
-        Me.lbl12.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbl12.Location = New System.Drawing.Point(16, 40)
-        Me.lbl12.Name = "lbl12"
-        Me.lbl12.Size = New System.Drawing.Size(584, 24)
-        Me.lbl12.TabIndex = 5
-        Me.lbl12.Text = "Cost For Month"
-        Me.lbl12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblcost.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblcost.Location = New System.Drawing.Point(16, 40)
+        Me.lblcost.Name = "lblcost"
+        Me.lblcost.Size = New System.Drawing.Size(584, 24)
+        Me.lblcost.TabIndex = 5
+        Me.lblcost.Text = "Cost For Month"
+        Me.lblcost.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblGroc
         '
